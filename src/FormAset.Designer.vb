@@ -81,7 +81,7 @@ Partial Class FormAset
         'ColAname
         '
         Me.ColAname.HeaderText = "属性名称"
-        Me.ColAname.Name = "ColAname"
+        Me.ColAname.Name = "colAname"
         '
         'ButtonDelete
         '
