@@ -90,7 +90,7 @@ Public Class FormAset
             Dim k As Integer
             k = Me.DGV1.SelectedRows(0).Index
             If k > -1 Then
-                If k = Me.DGV1.Rows.Count - 1 Then
+                If k = Me.DGV1.Rows.Count - 2 Then
                     Exit Sub
                 End If
                 For i As Integer = 0 To Me.DGV1.ColumnCount - 1
