@@ -87,7 +87,7 @@ Public Class FormAset
             MsgBox("只能选中一行移动哦！")
         Else
             Dim tempititle As String
-            Dim k As Integer
+            Dim k As Integer = -1
             k = Me.DGV1.SelectedRows(0).Index
             If k > -1 Then
                 If k = Me.DGV1.Rows.Count - 2 Then
@@ -98,9 +98,9 @@ Public Class FormAset
                     Me.DGV1.Rows(k).Cells(i).Value = Me.DGV1.Rows(k + 1).Cells(i).Value
                     Me.DGV1.Rows(k + 1).Cells(i).Value = tempititle
                 Next
+                Me.DGV1.Rows(k).Selected = False
+                Me.DGV1.Rows(k + 1).Selected = True
             End If
-            Me.DGV1.Rows(k).Selected = False
-            Me.DGV1.Rows(k + 1).Selected = True
         End If
     End Sub
 
