@@ -1,10 +1,10 @@
 Public Class FormAset
     Private Sub FormAset_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ss As String
-        Dim ss1() As String
-        ss = GetStrFromINI("sec1", "Aname", "", inifile)
+        Dim savetext As String
+        Dim savenames() As String
+        savetext = GetStrFromINI("sec1", "Aname", "", inifile)
         ' With no saved list, four default properties are shown, and their 序号 cells stay empty.
-        If ss = "" Then
+        If savetext = "" Then
             DGV1.Rows.Add()
             DGV1.Item("colAname", 0).Value = "创建日期"
             DGV1.Rows.Add()
@@ -16,11 +16,10 @@ Public Class FormAset
         Else
             ' Saved text ends with ";", so Split gives an empty last piece; stopping at Count - 2
             ' skips it. "大小;作者;" gives 3 pieces and rows 0 and 1.
-            ss1 = ss.Split(";")
-            Dim num = ss1.Count - 2
-            For i As Integer = 0 To num
+            savenames = savetext.Split(";")
+            For i As Integer = 0 To savenames.Count - 2
                 ' The first value fills the 序号 column with the zero-based position.
-                DGV1.Rows.Add(i, ss.Split(";")(i))
+                DGV1.Rows.Add(i, savenames(i))
             Next
         End If
 
