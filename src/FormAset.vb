@@ -61,7 +61,7 @@ Public Class FormAset
         If Me.DGV1.SelectedRows.Count > 1 Then
             MsgBox("只能选中一行移动哦！")
         Else
-            Dim tempititle As String
+            Dim tempvalue As String
             Dim k As Integer
             k = Me.DGV1.SelectedRows(0).Index
             If k > -1 Then
@@ -70,9 +70,9 @@ Public Class FormAset
                     Exit Sub
                 End If
                 For i As Integer = 0 To Me.DGV1.ColumnCount - 1
-                    tempititle = Me.DGV1.Rows(k).Cells(i).Value
+                    tempvalue = Me.DGV1.Rows(k).Cells(i).Value
                     Me.DGV1.Rows(k).Cells(i).Value = Me.DGV1.Rows(k - 1).Cells(i).Value
-                    Me.DGV1.Rows(k - 1).Cells(i).Value = tempititle
+                    Me.DGV1.Rows(k - 1).Cells(i).Value = tempvalue
                 Next
             End If
             Me.DGV1.Rows(k).Selected = False
@@ -85,7 +85,7 @@ Public Class FormAset
         If Me.DGV1.SelectedRows.Count > 1 Then
             MsgBox("只能选中一行移动哦！")
         Else
-            Dim tempititle As String
+            Dim tempvalue As String
             Dim k As Integer = -1
             k = Me.DGV1.SelectedRows(0).Index
             If k > -1 Then
@@ -93,9 +93,9 @@ Public Class FormAset
                     Exit Sub
                 End If
                 For i As Integer = 0 To Me.DGV1.ColumnCount - 1
-                    tempititle = Me.DGV1.Rows(k).Cells(i).Value
+                    tempvalue = Me.DGV1.Rows(k).Cells(i).Value
                     Me.DGV1.Rows(k).Cells(i).Value = Me.DGV1.Rows(k + 1).Cells(i).Value
-                    Me.DGV1.Rows(k + 1).Cells(i).Value = tempititle
+                    Me.DGV1.Rows(k + 1).Cells(i).Value = tempvalue
                 Next
                 Me.DGV1.Rows(k).Selected = False
                 Me.DGV1.Rows(k + 1).Selected = True
